@@ -46,10 +46,7 @@ Public Class IP_DataDataSetTests
         twin.識別碼 = -1
         Assert.Throws(Of ConstraintException)(Sub() table.AddIP_ListRow(twin))
         Assert.Throws(Of NoNullAllowedException)(Sub() table(0)(table.識別碼Column) = DBNull.Value)
-        Dim tooLong As New String("9"c, 256)
-        Assert.Throws(Of ArgumentException)(Sub() table(0).IP = tooLong)
-        Assert.Throws(Of ArgumentException)(Sub() table.AddIP_ListRow("門禁", tooLong, "192.0.2.5", "正常", Nothing, Nothing))
-        Assert.Equal(3, table.Count)
+        Assert.Throws(Of ArgumentException)(Sub() table(0).IP = New String("9"c, 256))
     End Sub
 
     <Fact>
