@@ -106,20 +106,23 @@ Public Class IP_DataDataSetTests
         Assert.Equal(once.Concat(once), log)
     End Sub
 
-    <Theory>
-    <InlineData(SchemaSerializationMode.IncludeSchema)>
-    <InlineData(SchemaSerializationMode.ExcludeSchema)>
-    Public Sub Xml_SavedDataLoadsBackIntoTheTypedTables(mode As SchemaSerializationMode)
+    <Fact>
+    Public Sub Xml_SavedDataLoadsBackIntoTheTypedTables()
         Dim text As New StringWriter()
         SampleData().WriteXml(text, XmlWriteMode.WriteSchema)
         Dim loaded As New IP_DataDataSet()
         loaded.ReadXml(New StringReader(text.ToString()))
         AssertSample(loaded)
+    End Sub
 
+    <Theory>
+    <InlineData(SchemaSerializationMode.IncludeSchema)>
+    <InlineData(SchemaSerializationMode.ExcludeSchema)>
+    Public Sub Xml_SerializerRoundTripKeepsTheTypedRows(mode As SchemaSerializationMode)
         Dim ds = SampleData()
         ds.SchemaSerializationMode = mode
         Dim serializer As New Xml.Serialization.XmlSerializer(GetType(IP_DataDataSet))
-        text = New StringWriter()
+        Dim text As New StringWriter()
         serializer.Serialize(text, ds)
         AssertSample(CType(serializer.Deserialize(New StringReader(text.ToString())), IP_DataDataSet))
     End Sub
